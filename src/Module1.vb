@@ -6,7 +6,7 @@ Module Module1
         ' The handler is registered before Run so exceptions on the Windows Forms UI thread reach
         ' it; exceptions on other threads do not.
         AddHandler System.Windows.Forms.Application.ThreadException, AddressOf GeneralErrorHandler
-        System.Windows.Forms.Application.Run(New Haubtfenster())
+        System.Windows.Forms.Application.Run(Haubtfenster)
     End Sub
     Private Sub GeneralErrorHandler(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
         Dim result As MsgBoxResult
@@ -237,7 +237,7 @@ Err_:
         Dim file_contents As String = txt_in.ReadToEnd
 
         ' See if a Chr(0) is in the string.
-        Dim zero_pos As Long = InStr(file_contents, Chr$(0))
+        Dim zero_pos As Long = InStr(file_contents, Chr(0))
         If zero_pos > 0 Then
             ' Get just the part before the Chr(0).
             Dim pre_string As String = Microsoft.VisualBasic.Left$(file_contents, zero_pos - 1)
@@ -301,7 +301,7 @@ Err_:
         Dim WebClient2 As New System.Net.WebClient
         Dim VersionInfo As String = ""
         Dim TextInfo As String = ""
-        Dim UpdateAdress As String = "https://www.updates.example/"
+        Dim UpdateAdress As String = System.Configuration.ConfigurationManager.AppSettings("UpdateAdress")
         Dim UpdateWindow As Integer = 0
 
         Try
