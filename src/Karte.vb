@@ -14,7 +14,6 @@ Public Class Karte
     ''' Zeigt Breite und Länge des aktuellen Datensatzes.
     ''' </summary>
     Private Sub PositionAnzeigen()
-        If SatzArray Is Nothing Then Exit Sub
         Label221.Text = SatzArray(index_latitude)
         Label222.Text = SatzArray(index_longitude)
     End Sub

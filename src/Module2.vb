@@ -1,7 +1,7 @@
 Module Module2
     ' Die Logdatei: Zeilen (0 = Kopfzeile), Anzahl der Datensätze und der aktuelle Datensatz
     Public slines() As String
-    Public SatzArray() As String
+    Public SatzArray() As String = {""}   'vor dem ersten Log ein leerer Datensatz
     Public AnzahlDatensaetze As Integer
     Public AktuellerDatensatz As Integer
     Public Trenner As String = ","
@@ -77,10 +77,11 @@ Module Module2
             End Select
         Next
 
-        ' Der erste Datensatz ist der aktuelle; seine Zellen mit Spannung ergeben den Multiplikator.
+        ' Der erste Datensatz ist der aktuelle (ohne Datensätze ein leerer); seine Zellen mit
+        ' Spannung ergeben den Multiplikator.
         Multiplikator = 0
         AktuellerDatensatz = 1
-        SatzArray = Nothing
+        ReDim SatzArray(Spalten.Length - 1)
         If AnzahlDatensaetze > 0 Then
             SatzArray = Split(slines(1), Trenner)
             For Each Zelle As Integer In {index_battery_cell1, index_battery_cell2, index_battery_cell3, index_battery_cell4, index_battery_cell5, index_battery_cell6}
@@ -94,7 +95,7 @@ Module Module2
     ''' bleibt ihr Label wie es ist.
     ''' </summary>
     Public Sub FülleEnergieAnzeige()
-        If SatzArray Is Nothing Then Exit Sub
+        If AnzahlDatensaetze = 0 Then Exit Sub
         With Energie
             Dim Zellen() As Label = {.Label200, .Label198, .Label196, .Label192, .Label380, .Label382}
             Dim Spalten() As Integer = {index_battery_cell1, index_battery_cell2, index_battery_cell3, index_battery_cell4, index_battery_cell5, index_battery_cell6}

@@ -32,7 +32,6 @@ Public Class Stat_Speed
                     'add Multipoints
                     Chart1.Series(0).Points.AddXY(s, Val(SatzArray(index_Speed)))
                     Chart2.Series(0).Points.AddXY(s, Val(SatzArray(index_altitude)))
-                    Chart2.Series(0).Points.AddXY(s, Val(SatzArray(index_altitude)))
                 Next
             End If
         Catch ex As Exception
