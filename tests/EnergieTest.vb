@@ -15,6 +15,7 @@ Public Class EnergieTest
             Assert.Equal({"31", "4500", "88", "17", "S1", "S2", "S3", "20207"}, { .Label194.Text, .Label148.Text, .Label228.Text, .Label164.Text, .Label154.Text, .Label168.Text, .Label7.Text, .Label5.Text})
             Assert.Equal("15.07.2019", .Label158.Text)
             Assert.False(.Timer1.Enabled)
+            Assert.NotNull(.Spannungszusammenbruch.BackgroundImage)
             .Button1.PerformClick()
             Assert.False(.Visible)
         End With

@@ -50,6 +50,13 @@ Public Class SettingTest
         With Formen.Karte
             Assert.True(.CheckBox1.Checked And .CheckBox2.Checked And .GMapControl.CanDragMap)
             Assert.False(.Label221.Visible Or .Label222.Visible)
+            ' MapDoppelklick: Play, wenn nichts läuft, sonst Pause
+            var_MapDoppelklick = True
+            Ini_Speichern()
+            Assert.True(Animationsstatus And .Timer1.Enabled)
+            Ini_Speichern()
+            Assert.False(Animationsstatus Or .Timer1.Enabled)
+            var_MapDoppelklick = False
             .Hide()
             var_PolygoneAktiv = False : var_InkognitoModus = False
             Ini_Speichern()
