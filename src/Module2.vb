@@ -19,7 +19,7 @@ Module Module2
     Public Animationsstatus As Boolean
     Public IniSpeichernFlag As Boolean
 
-    ' Einstellungen (GPSLogAnalyzerLitchi.Ini und Dialog Setting)
+    ' Einstellungen (Ini-Datei im Programmordner und Dialog Setting)
     Public var_Logpfad, var_KMLGPXpfad, var_Datenbankpfad As String
     Public var_feet_faktor, var_mph_faktor, var_Fahrenheit_faktor As String
     Public var_Limits_maxHöhe, var_Limits_maxWeite, var_Limits_GoHoHöhe, var_Limits_LowBatteryLevel, var_Limits_CriticalBatteryLevel, var_Limits_CriticalBatteryTemperatur As String
