@@ -120,9 +120,7 @@ Module Module1
             ElseIf TypeOf (Control) Is Panel Then
                 ControlResize1(Control, X, Y)
             ElseIf TypeOf (Control) Is TabControl Then
-                ' A TabControl gets twice the horizontal factor, which doubles its left, width and
-                ' font scaling compared with every other control.
-                ControlResize1(Control, X * 2, Y)
+                ControlResize1(Control, X, Y)
             ElseIf TypeOf (Control) Is TabPage Then
                 ControlResize1(Control, X, Y)
             ElseIf TypeOf (Control) Is HScrollBar Then
@@ -197,7 +195,7 @@ Err_:
         ' another instance is running.
         If Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName).Length > 1 Then
             If bShowMsg Then MsgBox("Anwendung wird bereits ausgeführt!")
-            If bAppActivate Then AppActivate(Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)(1).Id)
+            If bAppActivate Then AppActivate(Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName).First(Function(p) p.Id <> Process.GetCurrentProcess.Id).Id)
             Return True
         Else
             Return False
@@ -273,14 +271,14 @@ Err_:
             ' EM_FMTLINES with wParam 1 makes the edit control insert a soft-break marker (CR CR
             ' LF) at every word-wrap point, so the Text read next holds one line per displayed row
             ' rather than per hard line break.
-            SendMessage(Haubtfenster.LogDateiBehälter.Handle, EM_FMTLINES, 1, 0)
+            SendMessage(oTextBox.Handle, EM_FMTLINES, 1, 0)
             Dim TxTInhalt As String = Nothing
 
             'Der gesamte Inhalt
-            TxTInhalt = Haubtfenster.LogDateiBehälter.Text
+            TxTInhalt = oTextBox.Text
 
             '** Dies ermoeglicht wieder Zeilenumbruch bei eingefuegten Daten. 
-            SendMessage(Haubtfenster.LogDateiBehälter.Handle, EM_FMTLINES, 0, 0)
+            SendMessage(oTextBox.Handle, EM_FMTLINES, 0, 0)
 
             'Wenn Zeilenkeine KNZ.konvention hat kann man diese hier umbrechen
             TxTInhalt = TxTInhalt.Replace(ChrW(CInt(&HD)), "")
@@ -307,6 +305,8 @@ Err_:
         Try
             VersionInfo = WebClient1.DownloadString(UpdateAdress & "VersionsUpdateLALitchi.txt")
         Catch
+            MessageBox.Show("Fehler beim UpdateCheck!" & vbCrLf & "Der Update-Server ist nicht erreichbar." & vbCrLf, "GPS LogAnalyzer(Litchi) UpdateCheck", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End Try
 
         ' The comparison is an exact match against the full four-part version string, so any
@@ -564,7 +564,7 @@ Err_:
             With ListBox.Items
                 For i As Integer = 0 To .Count - 1
                     ' CRLF goes only between items, so ListBoxRead gets the same item count back;
-                    ' an empty list writes an empty file, which reads back as one empty item.
+                    ' an empty list writes an empty file, which reads back as an empty list.
                     sw.Write(.Item(i) & IIf(i < .Count - 1, vbCrLf, ""))
                 Next
             End With
@@ -585,7 +585,8 @@ Err_:
                     ' The list is cleared before the file is read, so a read error leaves it empty
                     ' and returns False.
                     .Clear()
-                    .AddRange(My.Computer.FileSystem.ReadAllText(Filename, System.Text.Encoding.Default).Split(New String() {vbCrLf}, StringSplitOptions.None))
+                    Dim Inhalt As String = My.Computer.FileSystem.ReadAllText(Filename, System.Text.Encoding.Default)
+                    If Inhalt <> "" Then .AddRange(Inhalt.Split(New String() {vbCrLf}, StringSplitOptions.None))
                 End With
                 bResult = True
             Catch Ex As Exception
@@ -597,6 +598,7 @@ Err_:
     Public Function ZipFile(sFile As String, Optional sZipFile As String = "") As Boolean
         ' create a GZipStream
         ' using gzip
+        Dim xdestion As IO.FileStream = Nothing
 
         Try
 
@@ -611,7 +613,7 @@ Err_:
                     sZipFile += d.Name.Substring(0, d.Name.Length - d.Extension.Length) & ".gzip"
                     d = Nothing
                 End If
-                Dim xorg As IO.FileStream = New IO.FileStream(sFile, IO.FileMode.Open)
+                Dim xorg As IO.FileStream = New IO.FileStream(sFile, IO.FileMode.Open, IO.FileAccess.Read)
 
                 ' read the file data
 
@@ -624,7 +626,7 @@ Err_:
 
                 ' Create the compressor
 
-                Dim xdestion As IO.FileStream = New IO.FileStream(sZipFile, IO.FileMode.Create)
+                xdestion = New IO.FileStream(sZipFile, IO.FileMode.Create)
 
                 Dim xCompress As Compression.GZipStream = New Compression.GZipStream(xdestion, Compression.CompressionMode.Compress)
 
@@ -644,7 +646,11 @@ Err_:
             Return True
 
         Catch
-
+            ' The target is closed even if its last flush fails again, so no handle stays open.
+            Try
+                If Not IsNothing(xdestion) Then xdestion.Close()
+            Catch
+            End Try
             Return False
 
         End Try

@@ -41,6 +41,7 @@ Module Module4
             zeWriter.WriteLine("Limits_maxWeite=" & (var_Limits_maxWeite))
             zeWriter.WriteLine("Limits_GoHoHöhe=" & (var_Limits_GoHoHöhe))
             zeWriter.WriteLine("Limits_LowBatteryLevel=" & (var_Limits_LowBatteryLevel))
+            zeWriter.WriteLine("Limits_CriticalBatteryLevel=" & (var_Limits_CriticalBatteryLevel))
             zeWriter.WriteLine("Limits_CriticalBatteryTemperatur=" & (var_Limits_CriticalBatteryTemperatur))
             zeWriter.WriteLine("")
             zeWriter.WriteLine("[Marker]")
@@ -59,6 +60,7 @@ Module Module4
             ' alpha.
             zeWriter.WriteLine("PenFarbe=" & (var_PenFarbe.ToArgb().ToString()))
             zeWriter.WriteLine("KreuzFarbe=" & (var_KreuzFarbe.ToArgb().ToString))
+            zeWriter.WriteLine("FadenkreuzEinblenden=" & (var_FadenkreuzEinblenden))
             zeWriter.WriteLine("")
             zeWriter.WriteLine("StartOrt=" & (var_ort))
             zeWriter.WriteLine("InkognitoModus=" & (var_InkognitoModus))
@@ -116,13 +118,13 @@ Module Module4
                     End If
                 End With
             End If
+            IniSpeichernFlag = False
         Catch ex As Exception
             MsgBox("Fehler beim schreiben der Ini-Datei!" & vbNewLine & ex.ToString, MsgBoxStyle.Exclamation)
 
             Debug.WriteLine(ex.ToString)
             IniSpeichernFlag = True
         End Try
-        IniSpeichernFlag = False
     End Sub
 
     ''' <summary>
@@ -163,6 +165,8 @@ Module Module4
                     var_mph_faktor = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Speedfaktor="))
                 ElseIf InStr(strZeile, UCase("Feetfaktor=")) Then
                     var_feet_faktor = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Feetfaktor="))
+                ElseIf InStr(strZeile, UCase("Fahrenheitsfaktor=")) Then
+                    var_Fahrenheit_faktor = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Fahrenheitsfaktor="))
 
                 ElseIf InStr(strZeile, UCase("Limits_maxHöhe=")) Then
                     var_Limits_maxHöhe = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Limits_maxHöhe="))
@@ -218,6 +222,8 @@ Module Module4
                 ElseIf InStr(strZeile, UCase("KreuzFarbe=")) Then
                     Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("KreuzFarbe="))
                     var_KreuzFarbe = Color.FromArgb(CInt(Tmp_strZeile))
+                ElseIf InStr(strZeile, UCase("FadenkreuzEinblenden=")) Then
+                    var_FadenkreuzEinblenden = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("FadenkreuzEinblenden="))
 
                 ElseIf InStr(strZeile, UCase("Limits_CriticalBatteryTemperatur=")) Then
                     var_Limits_CriticalBatteryTemperatur = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Limits_CriticalBatteryTemperatur="))

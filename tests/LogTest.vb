@@ -47,6 +47,8 @@ Public Class LogTest
         ' nur Zellen mit Spannung im ersten Datensatz zählen
         Assert.Equal(4, Multiplikator)
         Assert.Equal({"1000", "5", "3800", "3810", "3820", "3830", "0", "0", "15260"}, SatzArray)
+        ' GetTxTLines liest das übergebene Textfeld
+        Assert.Equal({"a", "b"}, GetTxTLines(New TextBox With {.Multiline = True, .Text = "a" & vbCrLf & "b"}))
     End Sub
 
     <Fact>

@@ -13,6 +13,9 @@ Public Class SettingTest
         With Formen.Setting
             .TextBox6.Text = "0.5"
             .TextBox32.Text = "120"
+            .TextBox15.Text = "40"
+            .TextBox29.Text = "15"
+            .CheckBox2.Checked = True
             .CheckBox1.Checked = True
             .NumericUpDown1.Value = 4
             .Label25.BackColor = Color.Green
@@ -27,16 +30,17 @@ Public Class SettingTest
         Assert.Contains("PenFarbe=" & Color.Green.ToArgb(), Text)
 
         var_feet_faktor = "" : var_Limits_maxHöhe = "" : var_InkognitoModus = False : var_PfadBreite = "" : var_PenFarbe = Color.Empty
+        var_Fahrenheit_faktor = "" : var_Limits_CriticalBatteryLevel = "" : var_FadenkreuzEinblenden = False
         LoadIni()
-        Assert.Equal({"0.5", "120", "4"}, {var_feet_faktor, var_Limits_maxHöhe, var_PfadBreite})
-        Assert.True(var_InkognitoModus)
+        Assert.Equal({"0.5", "120", "4", "40", "15"}, {var_feet_faktor, var_Limits_maxHöhe, var_PfadBreite, var_Fahrenheit_faktor, var_Limits_CriticalBatteryLevel})
+        Assert.True(var_InkognitoModus And var_FadenkreuzEinblenden)
         Assert.Equal(Color.Green.ToArgb(), var_PenFarbe.ToArgb())
         With Formen.Setting
             Assert.Equal({"0.5", "120"}, { .TextBox6.Text, .TextBox32.Text})
             Assert.True(.CheckBox1.Checked)
             Assert.Equal(4D, .NumericUpDown1.Value)
         End With
-        var_InkognitoModus = False
+        var_InkognitoModus = False : var_FadenkreuzEinblenden = False
     End Sub
 
     <Fact>

@@ -21,4 +21,19 @@ Public Class StartTest
             Fenster.Close()
         Next
     End Sub
+
+    <Fact>
+    Public Sub BildschirmanpassungSkaliertTabControlWieAndere()
+        Dim Alt As Short = X_RESOLUTION
+        X_RESOLUTION = Screen.PrimaryScreen.Bounds.Width \ 2
+        Dim Knopf As New Button With {.Left = 10, .Width = 100}
+        Dim Reiter As New TabControl With {.Left = 10, .Width = 100}
+        Dim Fenster As New Form
+        Fenster.Controls.AddRange({Knopf, Reiter})
+        SetDeviceIndependentWindow(Fenster)
+        X_RESOLUTION = Alt
+        Fenster.Dispose()
+        Assert.NotEqual(100, Knopf.Width)
+        Assert.Equal({Knopf.Left, Knopf.Width}, {Reiter.Left, Reiter.Width})
+    End Sub
 End Class
