@@ -79,9 +79,6 @@ Module Module1
         X = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width / X_RESOLUTION
         Y = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height / Y_RESOLUTION
 
-        For Each Control As Control In FormName.Controls
-        Next
-
         ' Both ratios at 1 means the screen still matches the stored resolution, so nothing is
         ' rescaled.
         If X = 1 And Y = 1 Then Exit Sub
@@ -202,19 +199,19 @@ Err_:
         End If
     End Function
 
-    Public Function ControlResize1(ByRef Control As Control, ByRef X As Single, ByRef Y As Single)
+    Public Sub ControlResize1(ByRef Control As Control, ByRef X As Single, ByRef Y As Single)
         With Control
             ' The font size follows the horizontal factor only; the vertical factor affects bounds
             ' alone.
             .Font = New Font(.Font.FontFamily, .Font.Size * X, .Font.Style, GraphicsUnit.Point)
             .SetBounds(.Left * X, .Top * Y, .Width * X, .Height * Y)
         End With
-    End Function
-    Public Function ControlResize2(ByRef Control As Control, ByRef X As Single, ByRef Y As Single)
+    End Sub
+    Public Sub ControlResize2(ByRef Control As Control, ByRef X As Single, ByRef Y As Single)
         With Control
             .SetBounds(.Left * X, .Top * Y, .Width * X, .Height * Y)
         End With
-    End Function
+    End Sub
 #Region " Funktionen "
 
     ''' <summary>
@@ -281,7 +278,7 @@ Err_:
             SendMessage(oTextBox.Handle, EM_FMTLINES, 0, 0)
 
             'Wenn Zeilenkeine KNZ.konvention hat kann man diese hier umbrechen
-            TxTInhalt = TxTInhalt.Replace(ChrW(CInt(&HD)), "")
+            TxTInhalt = TxTInhalt.Replace(ChrW(&HD), "")
 
             Dim Zeilen As String() = Nothing 'Array mit den einzelnen Zeilen 
             Zeilen = TxTInhalt.Split(ControlChars.Lf) 'Das Text umbrechen und in Array aufteilen
@@ -667,7 +664,6 @@ Err_:
         ' stellt die Instanz einer Dateiinfo
         Dim myFile As New IO.FileInfo(sName)
         ' gibt die Erstellzeit aus
-        Dim msg As String = myFile.CreationTime
         Debug.Print("Erstellungsdatum: " & myFile.CreationTime)
         ' Gibt den letzten Zugriff aus
         Debug.Print("Letzter Zugriff: " & myFile.LastAccessTime)
