@@ -182,37 +182,27 @@ Module Module4
                 ElseIf InStr(strZeile, UCase("Marker2=")) Then
                     ' The marker, map and mode values are stored as text. Each variable's own type
                     ' decides how the upper-cased text is converted.
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Marker2="))
-                    var_Marker_WeitesteEntf = Tmp_strZeile
+                    var_Marker_WeitesteEntf = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Marker2="))
                 ElseIf InStr(strZeile, UCase("Marker3=")) Then
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Marker3="))
-                    var_Marker_HoechsteHoehe = Tmp_strZeile
+                    var_Marker_HoechsteHoehe = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Marker3="))
                 ElseIf InStr(strZeile, UCase("Marker4=")) Then
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Marker4="))
-                    var_Marker_SchnellsteSpeed = Tmp_strZeile
+                    var_Marker_SchnellsteSpeed = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Marker4="))
                 ElseIf InStr(strZeile, UCase("PlayMap=")) Then
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("PlayMap="))
-                    var_MapMove = Tmp_strZeile
+                    var_MapMove = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("PlayMap="))
                 ElseIf InStr(strZeile, UCase("MapDoppelklick=")) Then
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("MapDoppelklick="))
-                    var_MapDoppelklick = Tmp_strZeile
+                    var_MapDoppelklick = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("MapDoppelklick="))
                 ElseIf InStr(strZeile, UCase("InkognitoModus=")) Then
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("InkognitoModus="))
-                    var_InkognitoModus = Tmp_strZeile
+                    var_InkognitoModus = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("InkognitoModus="))
                 ElseIf InStr(strZeile, UCase("GermanFormat=")) Then
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("GermanFormat="))
-                    var_Germanformat = Tmp_strZeile
+                    var_Germanformat = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("GermanFormat="))
 
                 ElseIf InStr(strZeile, UCase("FlugPfadAktive=")) Then
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("FlugPfadAktive="))
-                    var_PolygoneAktiv = Tmp_strZeile
+                    var_PolygoneAktiv = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("FlugPfadAktive="))
 
                 ElseIf InStr(strZeile, UCase("Fenstergroesse=")) Then
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Fenstergroesse="))
-                    Var_FGr = Tmp_strZeile
+                    Var_FGr = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("Fenstergroesse="))
                 ElseIf InStr(strZeile, UCase("PfadBreite=")) Then
-                    Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("PfadBreite="))
-                    var_PfadBreite = Tmp_strZeile
+                    var_PfadBreite = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("PfadBreite="))
 
                 ElseIf InStr(strZeile, UCase("PenFarbe=")) Then
                     Dim Tmp_strZeile As String = Microsoft.VisualBasic.Right(strZeile, Len(strZeile) - Len("PenFarbe="))
@@ -379,7 +369,6 @@ Module Module4
                 ' agree when the file had no value.
                 If var_feet_faktor = "" Then var_feet_faktor = "0.3048"
                 If var_mph_faktor = "" Then var_mph_faktor = "1.6093"
-                If var_Fahrenheit_faktor = "" Then var_Fahrenheit_faktor = "33.8"
                 If var_Fahrenheit_faktor = "" Then var_Fahrenheit_faktor = "33.8"
 
                 'nun übertragen wir die variableninhalte in die objekte
