@@ -20,7 +20,6 @@ Public Class Stat_Speed
                 Dim i As Integer
                 Dim s As String
                 Dim ts As Long
-                i = 1
                 ' Starts at 1, so slines(0) is never plotted; slines needs AnzahlDatensaetze + 1
                 ' entries.
                 For i = 1 To AnzahlDatensaetze
@@ -49,7 +48,7 @@ Public Class Stat_Speed
     End Sub
     '--------------------------------------------------------------------------------------------------------
 
-    Private Sub Chart1_Click(sender As Object, e As EventArgs) Handles Chart2.Click
+    Private Sub Chart2_Click(sender As Object, e As EventArgs) Handles Chart2.Click
 
     End Sub
     '--------------------------------------------------------------------------------------------------------
